@@ -1,8 +1,3 @@
-Imports System.Globalization
-Imports System.IO
-Imports System.Reflection
-Imports System.Threading
-
 ' All tests stay in this one class, so that xunit runs them one after another on one thread.
 Public Class frHlavniTests
 
