@@ -91,20 +91,17 @@ Public Class frHlavni
 
     ' Klik na list box
     Private Sub lbSeznam_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lbSeznam.SelectedIndexChanged
-        Dim vybranyPrvek As String = lbSeznam.SelectedItem.ToString()
-        slInfo.Text = "Ze seznamu jste vybrali: " & vybranyPrvek
+        slInfo.Text = "Ze seznamu jste vybrali: " & lbSeznam.SelectedItem.ToString()
     End Sub
 
     ' Klik na textový seznam
     Private Sub udZnacky_Click(sender As Object, e As EventArgs) Handles udZnacky.Click
         ' ReadOnly means Text is either an item or the starting prompt "Vyberte značku".
-        Dim vybranaZnacka As String = udZnacky.Text
-        slInfo.Text = "Vybrali jste značku " & vybranaZnacka
+        slInfo.Text = "Vybrali jste značku " & udZnacky.Text
     End Sub
     ' Klik na textový seznam
     Private Sub udZnacky_DoubleClick(sender As Object, e As EventArgs) Handles udZnacky.DoubleClick
-        Dim vybranaZnacka As String = udZnacky.Text
-        slInfo.Text = "Vybrali jste značku " & vybranaZnacka
+        slInfo.Text = "Vybrali jste značku " & udZnacky.Text
     End Sub
 
     ' Menu Soubor Nový
@@ -128,9 +125,8 @@ Public Class frHlavni
             .InitialDirectory = "C:\KURS"
             .Title = "Vyberte složku, do které chcete umístit výsledky:"
             ' The dialog only picks a name; nothing is written to the file.
-            Dim vysledek As DialogResult = .ShowDialog
             Dim vyjadreni As String
-            If vysledek = Windows.Forms.DialogResult.OK Then
+            If .ShowDialog = Windows.Forms.DialogResult.OK Then
                 vyjadreni = "Vybrali jste soubor " & .FileName
             Else
                 vyjadreni = "Formulář pro výběr souboru jste stornovali."
@@ -143,12 +139,9 @@ Public Class frHlavni
     Private Sub SložkaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SložkaToolStripMenuItem.Click
         With fbSlozka
             .Description = "Vyberte složku:"
-            Dim vysledek As DialogResult = .ShowDialog
             Dim vyjadreni As String
-            Dim zvolenaSlozka As String
-            If vysledek = Windows.Forms.DialogResult.OK Then
-                zvolenaSlozka = .SelectedPath
-                vyjadreni = "Vybrali jste složku " & zvolenaSlozka
+            If .ShowDialog = Windows.Forms.DialogResult.OK Then
+                vyjadreni = "Vybrali jste složku " & .SelectedPath
             Else
                 vyjadreni = "Formulář pro výběr složky jste stornovali."
             End If
@@ -159,9 +152,8 @@ Public Class frHlavni
     ' Menu Barva
     Private Sub BarvaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BarvaToolStripMenuItem.Click
         With cdBarvy
-            Dim vysledek As DialogResult = .ShowDialog
             Dim vyjadreni As String
-            If vysledek = Windows.Forms.DialogResult.OK Then
+            If .ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' Applied only on OK, so Cancel leaves the previous colour.
                 Dim barva As Color = .Color
                 lbBarva.BackColor = barva
