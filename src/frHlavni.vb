@@ -67,7 +67,7 @@ Public Class frHlavni
             vysledek = "Posuvník je úplně vlevo."
         ElseIf pozice < limit Then
             ' The value is shown as a percentage only because the range is 0 to 100.
-            vysledek = "Posuvník je na " & pozice.ToString.Trim & " %."
+            vysledek = "Posuvník je na " & pozice.ToString & " %."
         Else
             vysledek = "Posuvník je úplně vpravo."
         End If
@@ -79,7 +79,7 @@ Public Class frHlavni
 
     ' Nastavení čítače
     Private Sub udCitac_ValueChanged(sender As Object, e As EventArgs) Handles udCitac.ValueChanged
-        slInfo.Text = "Na čítači jste nastavili hodnotu " & udCitac.Value.ToString.Trim & "."
+        slInfo.Text = "Na čítači jste nastavili hodnotu " & udCitac.Value.ToString & "."
     End Sub
 
     ' Kalendář
