@@ -53,7 +53,7 @@ Public Class frHlavni
         sbInfo()
     End Sub
 
-    ' Informace o posuvníku a posuvníku
+    ' Informace o posuvníku a ukazateli průběhu
     Private Sub sbInfo()
         ' Called from both Scroll (user drag) and ValueChanged (also fired when code sets Value),
         ' so it must give the same result when run twice for one move.
