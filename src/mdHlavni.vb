@@ -6,11 +6,9 @@ Module mdHlavni
     <STAThread()> _
     Public Sub Main()
         Dim frm As New frHlavni
-        Dim vysl As DialogResult
 
         ' Blocks until the window closes.
-        vysl = frm.ShowDialog()
-        MsgBox("Ukončeno s kódem " & vysl.ToString)
+        MsgBox("Ukončeno s kódem " & frm.ShowDialog().ToString)
     End Sub
 
 End Module
